@@ -1,5 +1,3 @@
-Imports System.Windows.Forms
-
 ' Opens the main window the way Sub Main does, through My.Application.
 Friend Class MainWindow
     Inherits RuneCalc.My.MyApplication

@@ -1,6 +1,3 @@
-Imports System.Windows.Forms
-Imports Xunit
-
 ' Needs MONO_BROWSER_ENGINE=webkit and the stand-in engine of stubs/mono-webkit, as the README's
 ' test command sets them.
 Public Class NavigationTests
