@@ -5,9 +5,10 @@ Public Class ButtonsAndAboutTests
         ' Mono finds C:\Windows\system32\calc.exe as a file name in the working folder, then runs it
         ' by the same name with slashes; both names here are scripts that leave a mark.
         Dim folder = Path.Combine(Path.GetTempPath(), Path.GetRandomFileName())
+        Dim started = Function(program As String) Path.Combine(folder, program & ".started")
         Directory.CreateDirectory(Path.Combine(folder, "C:/Windows/system32"))
         For Each program In {"calc.exe", "notepad.exe"}
-            Dim script = "#!/bin/sh" & vbLf & "touch '" & Path.Combine(folder, program) & ".started'" & vbLf
+            Dim script = "#!/bin/sh" & vbLf & "touch '" & started(program) & "'" & vbLf
             File.WriteAllText(Path.Combine(folder, "C:/Windows/system32/" & program), script)
             File.WriteAllText(Path.Combine(folder, "C:\Windows\system32\" & program), script)
         Next
@@ -23,11 +24,11 @@ Public Class ButtonsAndAboutTests
             Environment.CurrentDirectory = before
         End Try
         Dim deadline = Now.AddSeconds(10)
-        Do Until File.Exists(Path.Combine(folder, "calc.exe.started")) AndAlso File.Exists(Path.Combine(folder, "notepad.exe.started")) OrElse Now > deadline
+        Do Until File.Exists(started("calc.exe")) AndAlso File.Exists(started("notepad.exe")) OrElse Now > deadline
             Threading.Thread.Sleep(100)
         Loop
-        Assert.True(File.Exists(Path.Combine(folder, "calc.exe.started")), "calculator not started")
-        Assert.True(File.Exists(Path.Combine(folder, "notepad.exe.started")), "Notepad not started")
+        Assert.True(File.Exists(started("calc.exe")), "calculator not started")
+        Assert.True(File.Exists(started("notepad.exe")), "Notepad not started")
         Directory.Delete(folder, True)
     End Sub
 
