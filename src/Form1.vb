@@ -17,23 +17,23 @@ Public Class Form1
     ''' Changing the URL pattern means editing every one of them in the same way.
     ''' </summary>
     Private Sub AgilityToolStripMenuItem_Click(sender As System.Object, e As System.EventArgs) Handles AgilityToolStripMenuItem.Click
-        webbrowser1.Navigate("http://runehq.com/calculators/rs2/c.swf?calc=SkillsCalculator&amp;amp;calcName=Agility")
+        webbrowser1.Navigate("http://runehq.com/calculators/rs2/c.swf?calc=SkillsCalculator&calcName=Agility")
     End Sub
 
     Private Sub AttackToolStripMenuItem_Click(sender As System.Object, e As System.EventArgs) Handles AttackToolStripMenuItem.Click
-        webbrowser1.Navigate("http://runehq.com/calculators/rs2/c.swf?calc=SkillsCalculator&amp;amp;calcName=Attack")
+        webbrowser1.Navigate("http://runehq.com/calculators/rs2/c.swf?calc=SkillsCalculator&calcName=Attack")
     End Sub
 
     Private Sub ConstructionToolStripMenuItem_Click(sender As System.Object, e As System.EventArgs) Handles ConstructionToolStripMenuItem.Click
-        webbrowser1.Navigate("http://runehq.com/calculators/rs2/c.swf?calc=SkillsCalculator&amp;amp;calcName=Construction")
+        webbrowser1.Navigate("http://runehq.com/calculators/rs2/c.swf?calc=SkillsCalculator&calcName=Construction")
     End Sub
 
     Private Sub CookingToolStripMenuItem_Click(sender As System.Object, e As System.EventArgs) Handles CookingToolStripMenuItem.Click
-        webbrowser1.Navigate("http://runehq.com/calculators/rs2/c.swf?calc=SkillsCalculator&amp;amp;calcName=Cooking")
+        webbrowser1.Navigate("http://runehq.com/calculators/rs2/c.swf?calc=SkillsCalculator&calcName=Cooking")
     End Sub
 
     Private Sub CraftingToolStripMenuItem_Click(sender As System.Object, e As System.EventArgs) Handles CraftingToolStripMenuItem.Click
-        webbrowser1.Navigate("http://runehq.com/calculators/rs2/c.swf?calc=SkillsCalculator&amp;amp;calcName=Crafting")
+        webbrowser1.Navigate("http://runehq.com/calculators/rs2/c.swf?calc=SkillsCalculator&calcName=Crafting")
     End Sub
 
     ''' <summary>
@@ -41,67 +41,67 @@ Public Class Form1
     ''' passed is Defence, matching the menu text rather than the field name.
     ''' </summary>
     Private Sub DefeneToolStripMenuItem_Click(sender As System.Object, e As System.EventArgs) Handles DefeneToolStripMenuItem.Click
-        webbrowser1.Navigate("http://runehq.com/calculators/rs2/c.swf?calc=SkillsCalculator&amp;amp;calcName=Defence")
+        webbrowser1.Navigate("http://runehq.com/calculators/rs2/c.swf?calc=SkillsCalculator&calcName=Defence")
     End Sub
 
     Private Sub FarmingToolStripMenuItem_Click(sender As System.Object, e As System.EventArgs) Handles FarmingToolStripMenuItem.Click
-        webbrowser1.Navigate("http://runehq.com/calculators/rs2/c.swf?calc=SkillsCalculator&amp;amp;calcName=Farming")
+        webbrowser1.Navigate("http://runehq.com/calculators/rs2/c.swf?calc=SkillsCalculator&calcName=Farming")
     End Sub
 
     Private Sub FiremakingToolStripMenuItem_Click(sender As System.Object, e As System.EventArgs) Handles FiremakingToolStripMenuItem.Click
-        webbrowser1.Navigate("http://runehq.com/calculators/rs2/c.swf?calc=SkillsCalculator&amp;amp;calcName=Firemaking")
+        webbrowser1.Navigate("http://runehq.com/calculators/rs2/c.swf?calc=SkillsCalculator&calcName=Firemaking")
     End Sub
 
     Private Sub FishingToolStripMenuItem_Click(sender As System.Object, e As System.EventArgs) Handles FishingToolStripMenuItem.Click
-        webbrowser1.Navigate("http://runehq.com/calculators/rs2/c.swf?calc=SkillsCalculator&amp;amp;calcName=Fishing")
+        webbrowser1.Navigate("http://runehq.com/calculators/rs2/c.swf?calc=SkillsCalculator&calcName=Fishing")
     End Sub
 
     Private Sub FletchingToolStripMenuItem_Click(sender As System.Object, e As System.EventArgs) Handles FletchingToolStripMenuItem.Click
-        webbrowser1.Navigate("http://runehq.com/calculators/rs2/c.swf?calc=SkillsCalculator&amp;amp;calcName=Fletching")
+        webbrowser1.Navigate("http://runehq.com/calculators/rs2/c.swf?calc=SkillsCalculator&calcName=Fletching")
     End Sub
 
     Private Sub HerbloreToolStripMenuItem_Click(sender As System.Object, e As System.EventArgs) Handles HerbloreToolStripMenuItem.Click
-        webbrowser1.Navigate("http://runehq.com/calculators/rs2/c.swf?calc=SkillsCalculator&amp;amp;calcName=Herblore")
+        webbrowser1.Navigate("http://runehq.com/calculators/rs2/c.swf?calc=SkillsCalculator&calcName=Herblore")
     End Sub
 
     Private Sub HitpointsToolStripMenuItem_Click(sender As System.Object, e As System.EventArgs) Handles HitpointsToolStripMenuItem.Click
-        webbrowser1.Navigate("http://runehq.com/calculators/rs2/c.swf?calc=SkillsCalculator&amp;amp;calcName=Hitpoints")
+        webbrowser1.Navigate("http://runehq.com/calculators/rs2/c.swf?calc=SkillsCalculator&calcName=Hitpoints")
     End Sub
 
     Private Sub HunterToolStripMenuItem_Click(sender As System.Object, e As System.EventArgs) Handles HunterToolStripMenuItem.Click
-        webbrowser1.Navigate("http://runehq.com/calculators/rs2/c.swf?calc=SkillsCalculator&amp;amp;calcName=Hunter")
+        webbrowser1.Navigate("http://runehq.com/calculators/rs2/c.swf?calc=SkillsCalculator&calcName=Hunter")
     End Sub
 
     Private Sub MagicToolStripMenuItem_Click(sender As System.Object, e As System.EventArgs) Handles MagicToolStripMenuItem.Click
-        webbrowser1.Navigate("http://runehq.com/calculators/rs2/c.swf?calc=SkillsCalculator&amp;amp;calcName=Magic")
+        webbrowser1.Navigate("http://runehq.com/calculators/rs2/c.swf?calc=SkillsCalculator&calcName=Magic")
     End Sub
 
     Private Sub MiningToolStripMenuItem_Click(sender As System.Object, e As System.EventArgs) Handles MiningToolStripMenuItem.Click
-        webbrowser1.Navigate("http://runehq.com/calculators/rs2/c.swf?calc=SkillsCalculator&amp;amp;calcName=Mining")
+        webbrowser1.Navigate("http://runehq.com/calculators/rs2/c.swf?calc=SkillsCalculator&calcName=Mining")
     End Sub
 
     Private Sub PrayerToolStripMenuItem_Click(sender As System.Object, e As System.EventArgs) Handles PrayerToolStripMenuItem.Click
-        webbrowser1.Navigate("http://runehq.com/calculators/rs2/c.swf?calc=SkillsCalculator&amp;amp;calcName=Prayer")
+        webbrowser1.Navigate("http://runehq.com/calculators/rs2/c.swf?calc=SkillsCalculator&calcName=Prayer")
     End Sub
 
     Private Sub RangedToolStripMenuItem_Click(sender As System.Object, e As System.EventArgs) Handles RangedToolStripMenuItem.Click
-        webbrowser1.Navigate("http://runehq.com/calculators/rs2/c.swf?calc=SkillsCalculator&amp;amp;calcName=Ranged")
+        webbrowser1.Navigate("http://runehq.com/calculators/rs2/c.swf?calc=SkillsCalculator&calcName=Ranged")
     End Sub
 
     Private Sub RunecraftingToolStripMenuItem_Click(sender As System.Object, e As System.EventArgs) Handles RunecraftingToolStripMenuItem.Click
-        webbrowser1.Navigate("http://runehq.com/calculators/rs2/c.swf?calc=SkillsCalculator&amp;amp;calcName=Runecrafting")
+        webbrowser1.Navigate("http://runehq.com/calculators/rs2/c.swf?calc=SkillsCalculator&calcName=Runecrafting")
     End Sub
 
     Private Sub SlayerToolStripMenuItem_Click(sender As System.Object, e As System.EventArgs) Handles SlayerToolStripMenuItem.Click
-        webbrowser1.Navigate("http://runehq.com/calculators/rs2/c.swf?calc=SkillsCalculator&amp;amp;calcName=Slayer")
+        webbrowser1.Navigate("http://runehq.com/calculators/rs2/c.swf?calc=SkillsCalculator&calcName=Slayer")
     End Sub
 
     Private Sub SmithingToolStripMenuItem_Click(sender As System.Object, e As System.EventArgs) Handles SmithingToolStripMenuItem.Click
-        webbrowser1.Navigate("http://runehq.com/calculators/rs2/c.swf?calc=SkillsCalculator&amp;amp;calcName=Smithing")
+        webbrowser1.Navigate("http://runehq.com/calculators/rs2/c.swf?calc=SkillsCalculator&calcName=Smithing")
     End Sub
 
     Private Sub StrengthToolStripMenuItem_Click(sender As System.Object, e As System.EventArgs) Handles StrengthToolStripMenuItem.Click
-        webbrowser1.Navigate("http://runehq.com/calculators/rs2/c.swf?calc=SkillsCalculator&amp;amp;calcName=Strength")
+        webbrowser1.Navigate("http://runehq.com/calculators/rs2/c.swf?calc=SkillsCalculator&calcName=Strength")
     End Sub
 
     ''' <summary>
@@ -113,15 +113,15 @@ Public Class Form1
     End Sub
 
     Private Sub SummoningToolStripMenuItem_Click(sender As System.Object, e As System.EventArgs) Handles SummoningToolStripMenuItem.Click
-        webbrowser1.Navigate("http://runehq.com/calculators/rs2/c.swf?calc=SkillsCalculator&amp;amp;calcName=Summoning")
+        webbrowser1.Navigate("http://runehq.com/calculators/rs2/c.swf?calc=SkillsCalculator&calcName=Summoning")
     End Sub
 
     Private Sub ThievingToolStripMenuItem_Click(sender As System.Object, e As System.EventArgs) Handles ThievingToolStripMenuItem.Click
-        webbrowser1.Navigate("http://runehq.com/calculators/rs2/c.swf?calc=SkillsCalculator&amp;amp;calcName=Thieving")
+        webbrowser1.Navigate("http://runehq.com/calculators/rs2/c.swf?calc=SkillsCalculator&calcName=Thieving")
     End Sub
 
     Private Sub WoodcuttingToolStripMenuItem_Click(sender As System.Object, e As System.EventArgs) Handles WoodcuttingToolStripMenuItem.Click
-        webbrowser1.Navigate("http://runehq.com/calculators/rs2/c.swf?calc=SkillsCalculator&amp;amp;calcName=Woodcutting")
+        webbrowser1.Navigate("http://runehq.com/calculators/rs2/c.swf?calc=SkillsCalculator&calcName=Woodcutting")
     End Sub
 
 

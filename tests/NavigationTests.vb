@@ -14,9 +14,9 @@ Public Class NavigationTests
     <Fact>
     Public Sub SkillCalculatorsLoadTheirPages()
         Using form = MainWindow.Open()
-            Assert.Equal("http://runehq.com/calculators/rs2/c.swf?calc=SkillsCalculator&amp;amp;calcName=Agility", Loads(form, form.AgilityToolStripMenuItem))
-            Assert.Equal("http://runehq.com/calculators/rs2/c.swf?calc=SkillsCalculator&amp;amp;calcName=Defence", Loads(form, form.DefeneToolStripMenuItem))
-            Assert.Equal("http://runehq.com/calculators/rs2/c.swf?calc=SkillsCalculator&amp;amp;calcName=Woodcutting", Loads(form, form.WoodcuttingToolStripMenuItem))
+            Assert.Equal("http://runehq.com/calculators/rs2/c.swf?calc=SkillsCalculator&calcName=Agility", Loads(form, form.AgilityToolStripMenuItem))
+            Assert.Equal("http://runehq.com/calculators/rs2/c.swf?calc=SkillsCalculator&calcName=Defence", Loads(form, form.DefeneToolStripMenuItem))
+            Assert.Equal("http://runehq.com/calculators/rs2/c.swf?calc=SkillsCalculator&calcName=Woodcutting", Loads(form, form.WoodcuttingToolStripMenuItem))
         End Using
     End Sub
 
