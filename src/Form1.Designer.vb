@@ -28,7 +28,7 @@ Partial Class Form1
         Me.RuneHQSkillCalculatorsToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
         Me.CraftingToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
         Me.AgilityToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
-        Me.DefeneToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
+        Me.DefenceToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
         Me.MagicToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
         Me.RangedToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
         Me.StrengthToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
@@ -94,7 +94,7 @@ Partial Class Form1
         '
         'RuneHQSkillCalculatorsToolStripMenuItem
         '
-        Me.RuneHQSkillCalculatorsToolStripMenuItem.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.AgilityToolStripMenuItem, Me.AttackToolStripMenuItem, Me.ConstructionToolStripMenuItem, Me.CookingToolStripMenuItem, Me.CraftingToolStripMenuItem, Me.DefeneToolStripMenuItem, Me.FarmingToolStripMenuItem, Me.FiremakingToolStripMenuItem, Me.FishingToolStripMenuItem, Me.FletchingToolStripMenuItem, Me.HerbloreToolStripMenuItem, Me.HitpointsToolStripMenuItem, Me.HunterToolStripMenuItem, Me.MagicToolStripMenuItem, Me.MiningToolStripMenuItem, Me.PrayerToolStripMenuItem, Me.RangedToolStripMenuItem, Me.RunecraftingToolStripMenuItem, Me.SlayerToolStripMenuItem, Me.SmithingToolStripMenuItem, Me.StrengthToolStripMenuItem})
+        Me.RuneHQSkillCalculatorsToolStripMenuItem.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.AgilityToolStripMenuItem, Me.AttackToolStripMenuItem, Me.ConstructionToolStripMenuItem, Me.CookingToolStripMenuItem, Me.CraftingToolStripMenuItem, Me.DefenceToolStripMenuItem, Me.FarmingToolStripMenuItem, Me.FiremakingToolStripMenuItem, Me.FishingToolStripMenuItem, Me.FletchingToolStripMenuItem, Me.HerbloreToolStripMenuItem, Me.HitpointsToolStripMenuItem, Me.HunterToolStripMenuItem, Me.MagicToolStripMenuItem, Me.MiningToolStripMenuItem, Me.PrayerToolStripMenuItem, Me.RangedToolStripMenuItem, Me.RunecraftingToolStripMenuItem, Me.SlayerToolStripMenuItem, Me.SmithingToolStripMenuItem, Me.StrengthToolStripMenuItem})
         Me.RuneHQSkillCalculatorsToolStripMenuItem.Name = "RuneHQSkillCalculatorsToolStripMenuItem"
         Me.RuneHQSkillCalculatorsToolStripMenuItem.Size = New System.Drawing.Size(102, 20)
         Me.RuneHQSkillCalculatorsToolStripMenuItem.Text = "Skill Calculators"
@@ -105,11 +105,11 @@ Partial Class Form1
         Me.AgilityToolStripMenuItem.Size = New System.Drawing.Size(143, 22)
         Me.AgilityToolStripMenuItem.Text = "Agility"
         '
-        'DefeneToolStripMenuItem
+        'DefenceToolStripMenuItem
         '
-        Me.DefeneToolStripMenuItem.Name = "DefeneToolStripMenuItem"
-        Me.DefeneToolStripMenuItem.Size = New System.Drawing.Size(143, 22)
-        Me.DefeneToolStripMenuItem.Text = "Defence"
+        Me.DefenceToolStripMenuItem.Name = "DefenceToolStripMenuItem"
+        Me.DefenceToolStripMenuItem.Size = New System.Drawing.Size(143, 22)
+        Me.DefenceToolStripMenuItem.Text = "Defence"
         '
         'MagicToolStripMenuItem
         '
@@ -424,7 +424,7 @@ Partial Class Form1
     Friend WithEvents ConstructionToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents CookingToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents CraftingToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
-    Friend WithEvents DefeneToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents DefenceToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents FarmingToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents FiremakingToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents FishingToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem

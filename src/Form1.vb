@@ -36,11 +36,7 @@ Public Class Form1
         webbrowser1.Navigate("http://runehq.com/calculators/rs2/c.swf?calc=SkillsCalculator&calcName=Crafting")
     End Sub
 
-    ''' <summary>
-    ''' The Handles clause must keep the designer field name exactly as spelled. The query value
-    ''' passed is Defence, matching the menu text rather than the field name.
-    ''' </summary>
-    Private Sub DefeneToolStripMenuItem_Click(sender As System.Object, e As System.EventArgs) Handles DefeneToolStripMenuItem.Click
+    Private Sub DefenceToolStripMenuItem_Click(sender As System.Object, e As System.EventArgs) Handles DefenceToolStripMenuItem.Click
         webbrowser1.Navigate("http://runehq.com/calculators/rs2/c.swf?calc=SkillsCalculator&calcName=Defence")
     End Sub
 

@@ -15,7 +15,7 @@ Public Class NavigationTests
     Public Sub SkillCalculatorsLoadTheirPages()
         Using form = MainWindow.Open()
             Assert.Equal("http://runehq.com/calculators/rs2/c.swf?calc=SkillsCalculator&calcName=Agility", Loads(form, form.AgilityToolStripMenuItem))
-            Assert.Equal("http://runehq.com/calculators/rs2/c.swf?calc=SkillsCalculator&calcName=Defence", Loads(form, form.DefeneToolStripMenuItem))
+            Assert.Equal("http://runehq.com/calculators/rs2/c.swf?calc=SkillsCalculator&calcName=Defence", Loads(form, form.DefenceToolStripMenuItem))
             Assert.Equal("http://runehq.com/calculators/rs2/c.swf?calc=SkillsCalculator&calcName=Woodcutting", Loads(form, form.WoodcuttingToolStripMenuItem))
         End Using
     End Sub
