@@ -61,7 +61,7 @@ Partial Class Form1
         Me.MaxHitRangedToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
         Me.MiscellaniaManagementToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
         Me.PestControlExperienceToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
-        Me.VToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
+        Me.PrayerDrainRateToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
         Me.PyramidPlunderToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
         Me.QuestRequirementsToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
         Me.RogueTraderToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
@@ -252,7 +252,7 @@ Partial Class Form1
         '
         'SpecialCalculatorsToolStripMenuItem
         '
-        Me.SpecialCalculatorsToolStripMenuItem.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.CombatExperienceToolStripMenuItem, Me.CombatLevelToolStripMenuItem, Me.EnergyRestorationToolStripMenuItem, Me.EquipmentBonusAndMaxHitToolStripMenuItem, Me.HousePlannerToolStripMenuItem, Me.MaxHitMeleeToolStripMenuItem, Me.MaxHitRangedToolStripMenuItem, Me.MiscellaniaManagementToolStripMenuItem, Me.PestControlExperienceToolStripMenuItem, Me.VToolStripMenuItem, Me.PyramidPlunderToolStripMenuItem, Me.QuestRequirementsToolStripMenuItem, Me.RogueTraderToolStripMenuItem})
+        Me.SpecialCalculatorsToolStripMenuItem.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.CombatExperienceToolStripMenuItem, Me.CombatLevelToolStripMenuItem, Me.EnergyRestorationToolStripMenuItem, Me.EquipmentBonusAndMaxHitToolStripMenuItem, Me.HousePlannerToolStripMenuItem, Me.MaxHitMeleeToolStripMenuItem, Me.MaxHitRangedToolStripMenuItem, Me.MiscellaniaManagementToolStripMenuItem, Me.PestControlExperienceToolStripMenuItem, Me.PrayerDrainRateToolStripMenuItem, Me.PyramidPlunderToolStripMenuItem, Me.QuestRequirementsToolStripMenuItem, Me.RogueTraderToolStripMenuItem})
         Me.SpecialCalculatorsToolStripMenuItem.Name = "SpecialCalculatorsToolStripMenuItem"
         Me.SpecialCalculatorsToolStripMenuItem.Size = New System.Drawing.Size(118, 20)
         Me.SpecialCalculatorsToolStripMenuItem.Text = "Special Calculators"
@@ -311,11 +311,11 @@ Partial Class Form1
         Me.PestControlExperienceToolStripMenuItem.Size = New System.Drawing.Size(235, 22)
         Me.PestControlExperienceToolStripMenuItem.Text = "Pest Control Experience"
         '
-        'VToolStripMenuItem
+        'PrayerDrainRateToolStripMenuItem
         '
-        Me.VToolStripMenuItem.Name = "VToolStripMenuItem"
-        Me.VToolStripMenuItem.Size = New System.Drawing.Size(235, 22)
-        Me.VToolStripMenuItem.Text = "Prayer Drain Rate"
+        Me.PrayerDrainRateToolStripMenuItem.Name = "PrayerDrainRateToolStripMenuItem"
+        Me.PrayerDrainRateToolStripMenuItem.Size = New System.Drawing.Size(235, 22)
+        Me.PrayerDrainRateToolStripMenuItem.Text = "Prayer Drain Rate"
         '
         'PyramidPlunderToolStripMenuItem
         '
@@ -454,7 +454,7 @@ Partial Class Form1
     Friend WithEvents MaxHitRangedToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents MiscellaniaManagementToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents PestControlExperienceToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
-    Friend WithEvents VToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents PrayerDrainRateToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents PyramidPlunderToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents QuestRequirementsToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents RogueTraderToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem

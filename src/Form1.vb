@@ -161,11 +161,7 @@ Public Class Form1
         webbrowser1.Navigate("http://runehq.com/calculators/rs2/PestControlCalculator.swf")
     End Sub
 
-    ''' <summary>
-    ''' The designer gives this item the text Prayer Drain Rate. The field name is kept as is
-    ''' because the Handles clause refers to it.
-    ''' </summary>
-    Private Sub VToolStripMenuItem_Click(sender As System.Object, e As System.EventArgs) Handles VToolStripMenuItem.Click
+    Private Sub PrayerDrainRateToolStripMenuItem_Click(sender As System.Object, e As System.EventArgs) Handles PrayerDrainRateToolStripMenuItem.Click
         webbrowser1.Navigate("http://runehq.com/calculators/rs2/PrayerDrainCalculator.swf")
     End Sub
 

@@ -24,7 +24,7 @@ Public Class NavigationTests
     Public Sub SpecialCalculatorsLoadTheirPages()
         Using form = MainWindow.Open()
             Assert.Equal("http://runehq.com//calculators/rs2/CombatExperienceCalculator.swf", Loads(form, form.CombatExperienceToolStripMenuItem))
-            Assert.Equal("http://runehq.com/calculators/rs2/PrayerDrainCalculator.swf", Loads(form, form.VToolStripMenuItem))
+            Assert.Equal("http://runehq.com/calculators/rs2/PrayerDrainCalculator.swf", Loads(form, form.PrayerDrainRateToolStripMenuItem))
         End Using
     End Sub
 
